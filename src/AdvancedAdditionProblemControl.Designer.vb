@@ -142,9 +142,9 @@ Partial Public Class AdvancedAdditionProblemControl
         'SignLabel
         '
         Me.SignLabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 20.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.SignLabel.Location = New System.Drawing.Point(261, 72)
+        Me.SignLabel.Location = New System.Drawing.Point(261, 64)
         Me.SignLabel.Name = "SignLabel"
-        Me.SignLabel.Size = New System.Drawing.Size(16, 16)
+        Me.SignLabel.Size = New System.Drawing.Size(16, 32)
         Me.SignLabel.TabIndex = 0
         Me.SignLabel.Text = "+"
         Me.SignLabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -153,20 +153,20 @@ Partial Public Class AdvancedAdditionProblemControl
         '
         Me.BottomNumberLabel.BackColor = System.Drawing.Color.Transparent
         Me.BottomNumberLabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 24.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.BottomNumberLabel.Location = New System.Drawing.Point(269, 64)
+        Me.BottomNumberLabel.Location = New System.Drawing.Point(269, 62)
         Me.BottomNumberLabel.Name = "BottomNumberLabel"
         Me.BottomNumberLabel.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.BottomNumberLabel.Size = New System.Drawing.Size(80, 32)
+        Me.BottomNumberLabel.Size = New System.Drawing.Size(80, 37)
         Me.BottomNumberLabel.TabIndex = 0
         Me.BottomNumberLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'Line1Label
         '
         Me.Line1Label.Font = New System.Drawing.Font("Microsoft Sans Serif", 24.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Line1Label.Location = New System.Drawing.Point(245, 96)
+        Me.Line1Label.Location = New System.Drawing.Point(245, 75)
         Me.Line1Label.Name = "Line1Label"
         Me.Line1Label.RightToLeft = System.Windows.Forms.RightToLeft.Yes
-        Me.Line1Label.Size = New System.Drawing.Size(112, 16)
+        Me.Line1Label.Size = New System.Drawing.Size(112, 37)
         Me.Line1Label.TabIndex = 0
         Me.Line1Label.Text = "______"
         Me.Line1Label.TextAlign = System.Drawing.ContentAlignment.BottomCenter
@@ -174,10 +174,10 @@ Partial Public Class AdvancedAdditionProblemControl
         'TopNumberLabel
         '
         Me.TopNumberLabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 24.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.TopNumberLabel.Location = New System.Drawing.Point(269, 32)
+        Me.TopNumberLabel.Location = New System.Drawing.Point(269, 30)
         Me.TopNumberLabel.Name = "TopNumberLabel"
         Me.TopNumberLabel.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.TopNumberLabel.Size = New System.Drawing.Size(80, 32)
+        Me.TopNumberLabel.Size = New System.Drawing.Size(80, 37)
         Me.TopNumberLabel.TabIndex = 0
         Me.TopNumberLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '

@@ -161,7 +161,7 @@ Partial Class AdvancedDivisionProblemControl
         Me.RemainderSignLabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 15.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RemainderSignLabel.Location = New System.Drawing.Point(322, 44)
         Me.RemainderSignLabel.Name = "RemainderSignLabel"
-        Me.RemainderSignLabel.Size = New System.Drawing.Size(16, 24)
+        Me.RemainderSignLabel.Size = New System.Drawing.Size(16, 25)
         Me.RemainderSignLabel.TabIndex = 0
         Me.RemainderSignLabel.Text = "r"
         Me.RemainderSignLabel.TextAlign = System.Drawing.ContentAlignment.TopCenter
@@ -275,10 +275,10 @@ Partial Class AdvancedDivisionProblemControl
         'Line1Label
         '
         Me.Line1Label.Font = New System.Drawing.Font("Microsoft Sans Serif", 24.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Line1Label.Location = New System.Drawing.Point(250, 119)
+        Me.Line1Label.Location = New System.Drawing.Point(250, 98)
         Me.Line1Label.Name = "Line1Label"
         Me.Line1Label.RightToLeft = System.Windows.Forms.RightToLeft.Yes
-        Me.Line1Label.Size = New System.Drawing.Size(88, 16)
+        Me.Line1Label.Size = New System.Drawing.Size(88, 37)
         Me.Line1Label.TabIndex = 0
         Me.Line1Label.Text = "____"
         Me.Line1Label.TextAlign = System.Drawing.ContentAlignment.BottomCenter
@@ -338,10 +338,10 @@ Partial Class AdvancedDivisionProblemControl
         'Line2Label
         '
         Me.Line2Label.Font = New System.Drawing.Font("Microsoft Sans Serif", 24.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Line2Label.Location = New System.Drawing.Point(250, 177)
+        Me.Line2Label.Location = New System.Drawing.Point(250, 156)
         Me.Line2Label.Name = "Line2Label"
         Me.Line2Label.RightToLeft = System.Windows.Forms.RightToLeft.Yes
-        Me.Line2Label.Size = New System.Drawing.Size(88, 16)
+        Me.Line2Label.Size = New System.Drawing.Size(88, 37)
         Me.Line2Label.TabIndex = 0
         Me.Line2Label.Text = "____"
         Me.Line2Label.TextAlign = System.Drawing.ContentAlignment.BottomCenter
@@ -453,10 +453,10 @@ Partial Class AdvancedDivisionProblemControl
         'Line3Label
         '
         Me.Line3Label.Font = New System.Drawing.Font("Microsoft Sans Serif", 24.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Line3Label.Location = New System.Drawing.Point(250, 235)
+        Me.Line3Label.Location = New System.Drawing.Point(250, 214)
         Me.Line3Label.Name = "Line3Label"
         Me.Line3Label.RightToLeft = System.Windows.Forms.RightToLeft.Yes
-        Me.Line3Label.Size = New System.Drawing.Size(88, 16)
+        Me.Line3Label.Size = New System.Drawing.Size(88, 37)
         Me.Line3Label.TabIndex = 0
         Me.Line3Label.Text = "____"
         Me.Line3Label.TextAlign = System.Drawing.ContentAlignment.BottomCenter
@@ -568,10 +568,10 @@ Partial Class AdvancedDivisionProblemControl
         'Line4Label
         '
         Me.Line4Label.Font = New System.Drawing.Font("Microsoft Sans Serif", 24.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Line4Label.Location = New System.Drawing.Point(250, 293)
+        Me.Line4Label.Location = New System.Drawing.Point(250, 272)
         Me.Line4Label.Name = "Line4Label"
         Me.Line4Label.RightToLeft = System.Windows.Forms.RightToLeft.Yes
-        Me.Line4Label.Size = New System.Drawing.Size(88, 16)
+        Me.Line4Label.Size = New System.Drawing.Size(88, 37)
         Me.Line4Label.TabIndex = 0
         Me.Line4Label.Text = "____"
         Me.Line4Label.TextAlign = System.Drawing.ContentAlignment.BottomCenter

@@ -158,9 +158,9 @@ Partial Public Class AdvancedSubtractionProblemControl
         'SignLabel
         '
         Me.SignLabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 20.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.SignLabel.Location = New System.Drawing.Point(261, 72)
+        Me.SignLabel.Location = New System.Drawing.Point(261, 64)
         Me.SignLabel.Name = "SignLabel"
-        Me.SignLabel.Size = New System.Drawing.Size(16, 16)
+        Me.SignLabel.Size = New System.Drawing.Size(16, 32)
         Me.SignLabel.TabIndex = 0
         Me.SignLabel.Text = "-"
         Me.SignLabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -169,20 +169,20 @@ Partial Public Class AdvancedSubtractionProblemControl
         '
         Me.BottomNumberLabel.BackColor = System.Drawing.Color.Transparent
         Me.BottomNumberLabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 24.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.BottomNumberLabel.Location = New System.Drawing.Point(269, 64)
+        Me.BottomNumberLabel.Location = New System.Drawing.Point(269, 62)
         Me.BottomNumberLabel.Name = "BottomNumberLabel"
         Me.BottomNumberLabel.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.BottomNumberLabel.Size = New System.Drawing.Size(80, 32)
+        Me.BottomNumberLabel.Size = New System.Drawing.Size(80, 37)
         Me.BottomNumberLabel.TabIndex = 0
         Me.BottomNumberLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'Line1Label
         '
         Me.Line1Label.Font = New System.Drawing.Font("Microsoft Sans Serif", 24.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Line1Label.Location = New System.Drawing.Point(245, 96)
+        Me.Line1Label.Location = New System.Drawing.Point(245, 75)
         Me.Line1Label.Name = "Line1Label"
         Me.Line1Label.RightToLeft = System.Windows.Forms.RightToLeft.Yes
-        Me.Line1Label.Size = New System.Drawing.Size(112, 16)
+        Me.Line1Label.Size = New System.Drawing.Size(112, 37)
         Me.Line1Label.TabIndex = 0
         Me.Line1Label.Text = "______"
         Me.Line1Label.TextAlign = System.Drawing.ContentAlignment.BottomCenter
@@ -204,40 +204,40 @@ Partial Public Class AdvancedSubtractionProblemControl
         'TopNumberThousandsLabel
         '
         Me.TopNumberThousandsLabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 24.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.TopNumberThousandsLabel.Location = New System.Drawing.Point(277, 32)
+        Me.TopNumberThousandsLabel.Location = New System.Drawing.Point(277, 30)
         Me.TopNumberThousandsLabel.Name = "TopNumberThousandsLabel"
         Me.TopNumberThousandsLabel.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.TopNumberThousandsLabel.Size = New System.Drawing.Size(16, 32)
+        Me.TopNumberThousandsLabel.Size = New System.Drawing.Size(16, 37)
         Me.TopNumberThousandsLabel.TabIndex = 0
         Me.TopNumberThousandsLabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'TopNumberOnesLabel
         '
         Me.TopNumberOnesLabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 24.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.TopNumberOnesLabel.Location = New System.Drawing.Point(325, 32)
+        Me.TopNumberOnesLabel.Location = New System.Drawing.Point(325, 30)
         Me.TopNumberOnesLabel.Name = "TopNumberOnesLabel"
         Me.TopNumberOnesLabel.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.TopNumberOnesLabel.Size = New System.Drawing.Size(16, 32)
+        Me.TopNumberOnesLabel.Size = New System.Drawing.Size(16, 37)
         Me.TopNumberOnesLabel.TabIndex = 0
         Me.TopNumberOnesLabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'TopNumberTensLabel
         '
         Me.TopNumberTensLabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 24.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.TopNumberTensLabel.Location = New System.Drawing.Point(309, 32)
+        Me.TopNumberTensLabel.Location = New System.Drawing.Point(309, 30)
         Me.TopNumberTensLabel.Name = "TopNumberTensLabel"
         Me.TopNumberTensLabel.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.TopNumberTensLabel.Size = New System.Drawing.Size(16, 32)
+        Me.TopNumberTensLabel.Size = New System.Drawing.Size(16, 37)
         Me.TopNumberTensLabel.TabIndex = 0
         Me.TopNumberTensLabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'TopNumberHundredsLabel
         '
         Me.TopNumberHundredsLabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 24.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.TopNumberHundredsLabel.Location = New System.Drawing.Point(293, 32)
+        Me.TopNumberHundredsLabel.Location = New System.Drawing.Point(293, 30)
         Me.TopNumberHundredsLabel.Name = "TopNumberHundredsLabel"
         Me.TopNumberHundredsLabel.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.TopNumberHundredsLabel.Size = New System.Drawing.Size(16, 32)
+        Me.TopNumberHundredsLabel.Size = New System.Drawing.Size(16, 37)
         Me.TopNumberHundredsLabel.TabIndex = 0
         Me.TopNumberHundredsLabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '

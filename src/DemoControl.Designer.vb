@@ -35,9 +35,9 @@ Partial Class DemoControl
         Me.LabelMainText.BackColor = System.Drawing.SystemColors.ControlDark
         Me.LabelMainText.Font = New System.Drawing.Font("Microsoft Sans Serif", 18.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LabelMainText.ForeColor = System.Drawing.Color.Gold
-        Me.LabelMainText.Location = New System.Drawing.Point(16, 4)
+        Me.LabelMainText.Location = New System.Drawing.Point(16, 2)
         Me.LabelMainText.Name = "LabelMainText"
-        Me.LabelMainText.Size = New System.Drawing.Size(168, 23)
+        Me.LabelMainText.Size = New System.Drawing.Size(168, 28)
         Me.LabelMainText.TabIndex = 7
         Me.LabelMainText.Text = "Demo Version"
         Me.LabelMainText.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
