@@ -43,9 +43,9 @@ Partial Class MoneyProblemControl
         Me.ResultStatus.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ResultStatus.ForeColor = System.Drawing.Color.Red
         Me.ResultStatus.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.ResultStatus.Location = New System.Drawing.Point(8, 216)
+        Me.ResultStatus.Location = New System.Drawing.Point(8, 128)
         Me.ResultStatus.Name = "ResultStatus"
-        Me.ResultStatus.Size = New System.Drawing.Size(184, 56)
+        Me.ResultStatus.Size = New System.Drawing.Size(184, 48)
         Me.ResultStatus.TabIndex = 0
         '
         'TypeOfProblemLabel
@@ -117,7 +117,7 @@ Partial Class MoneyProblemControl
         Me.QuestionLabel.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.QuestionLabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.QuestionLabel.ForeColor = System.Drawing.SystemColors.ControlLightLight
-        Me.QuestionLabel.Location = New System.Drawing.Point(8, 136)
+        Me.QuestionLabel.Location = New System.Drawing.Point(8, 64)
         Me.QuestionLabel.Name = "QuestionLabel"
         Me.QuestionLabel.Size = New System.Drawing.Size(184, 56)
         Me.QuestionLabel.TabIndex = 2
