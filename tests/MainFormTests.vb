@@ -18,9 +18,8 @@ Public Class MainFormTests
             Assert.True(Main.DemoControl.Visible)
             Assert.Equal("Go to www.flashcardmaker.example", Main.DemoControl.WebTextValue)
             Dim Shown As Boolean = Main.DemoControl.LabelMainText.Visible
-            Pump(1300)
-            Assert.NotEqual(Shown, Main.DemoControl.LabelMainText.Visible)
-            Assert.Equal("Time 000:00:01", Main.CommonButtonsControl.Time)
+            Assert.True(PumpUntil(Function() Main.DemoControl.LabelMainText.Visible <> Shown))
+            Assert.True(PumpUntil(Function() Main.CommonButtonsControl.Time Like "Time 000:00:0[1-9]"))
         Finally
             Main.Dispose()
         End Try

@@ -23,12 +23,20 @@ Public Module Ui
     End Sub
 
     Public Sub Pump(ByVal Milliseconds As Integer)
+        PumpUntil(Function() False, Milliseconds)
+    End Sub
+
+    ''' <summary>
+    ''' Runs the message loop until Condition holds or the time is up; returns Condition.
+    ''' </summary>
+    Public Function PumpUntil(ByVal Condition As Func(Of Boolean), Optional ByVal Milliseconds As Integer = 3000) As Boolean
         Dim Watch As Diagnostics.Stopwatch = Diagnostics.Stopwatch.StartNew()
-        Do While Watch.ElapsedMilliseconds < Milliseconds
+        Do Until Condition() OrElse Watch.ElapsedMilliseconds >= Milliseconds
             Application.DoEvents()
             Threading.Thread.Sleep(10)
         Loop
-    End Sub
+        Return Condition()
+    End Function
 
     ''' <summary>
     ''' Runs Action, which opens a modal dialog; Answer is called with the dialog once it shows,
