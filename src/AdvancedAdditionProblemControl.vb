@@ -336,9 +336,9 @@ Partial Public Class AdvancedAdditionProblemControl
         Try
 
             'Get User Answer
-            Dim UserAnswer As Integer = CInt(AnswerTextBox.Text)
-            ' CInt throws on empty or non-numeric text, and the Catch block handles both. Text
-            ' with a decimal point is accepted and rounded rather than rejected.
+            Dim UserAnswer As Integer = Integer.Parse(AnswerTextBox.Text)
+            ' Integer.Parse throws on empty or non-numeric text, and the Catch block handles both.
+            ' Text with a decimal point throws too rather than being rounded.
             Dim RealAnswer As Integer = DetermineRealAnswer()
 
             ' Set the strings used to log the problem status.

@@ -263,15 +263,15 @@ Public Class AdvancedDivisionProblemControl
             Dim AnswerAsInteger As Integer
             Dim RemainderAnswerAsInteger As Integer
 
-            ' CInt throws on empty or non-numeric text. Control then goes to the Catch, which
-            ' shows a message instead of a verdict.
-            AnswerAsInteger = CInt(AnswerLineFinalTextBox.Text)
+            ' Integer.Parse throws on empty or non-numeric text, decimals included. Control then
+            ' goes to the Catch, which shows a message instead of a verdict.
+            AnswerAsInteger = Integer.Parse(AnswerLineFinalTextBox.Text)
             If CurrentNumberOfDigits = PROBLEM_12_BY_1_NO_REM Then
                 ' The remainder box is hidden at this level, and every problem in this set divides
                 ' exactly, so the real remainder is 0.
                 RemainderAnswerAsInteger = 0
             Else
-                RemainderAnswerAsInteger = CInt(RemainderTextBox.Text)
+                RemainderAnswerAsInteger = Integer.Parse(RemainderTextBox.Text)
             End If
 
             Dim DetermineRealAnswerMain As Integer
@@ -294,9 +294,10 @@ Public Class AdvancedDivisionProblemControl
                 Me.WrongAnswer = True
             End If
         Catch
-            ' Checking only which boxes hold text decides whether to report a missing part. Any
-            ' other failure shows no message.
-            If (AnswerLineFinalTextBox.Text.Length > 0) And (RemainderTextBox.Text.Length = 0) Then
+            ' Checking only which boxes hold text decides whether to report a missing part; the
+            ' remainder is never missing at the no-remainder level. Any other failure shows no
+            ' message.
+            If (AnswerLineFinalTextBox.Text.Length > 0) And (RemainderTextBox.Text.Length = 0) And (CurrentNumberOfDigits <> PROBLEM_12_BY_1_NO_REM) Then
                 ResultStatusText = "Remainder is Missing."
             ElseIf (AnswerLineFinalTextBox.Text.Length = 0) And (RemainderTextBox.Text.Length > 0) Then
                 ResultStatusText = "Answer is Missing."

@@ -334,9 +334,9 @@ Public Class AdvancedMultiplicationProblemControl
 
         Try
 
-            ' The implicit String to Integer conversion throws for empty or non-numeric text. The
-            ' Catch below handles both cases.
-            UsersAnswer = AnswerLineFinalTextBox.Text
+            ' Integer.Parse throws for empty or non-numeric text, decimals included. The Catch below
+            ' handles both cases.
+            UsersAnswer = Integer.Parse(AnswerLineFinalTextBox.Text)
 
             CorrectAnswer = DetermineRealAnswer()
 
@@ -366,8 +366,8 @@ Public Class AdvancedMultiplicationProblemControl
             End If
         Finally
             ' This runs on every path, so focus returns to the final box even after a failed
-            ' conversion.
-            AnswerLineFinalTextBox.Focus()
+            ' conversion. A correct answer leaves the focus where the new problem put it.
+            If ResultStatusText <> "Correct" Then AnswerLineFinalTextBox.Focus()
             Invalidate()
         End Try
 

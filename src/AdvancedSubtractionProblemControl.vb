@@ -312,7 +312,7 @@ Partial Public Class AdvancedSubtractionProblemControl
         Try
 
             'Get users answer.
-            UserAnswer = CInt(AnswerTextBox.Text)
+            UserAnswer = Integer.Parse(AnswerTextBox.Text)
 
             'Get real answer.
             RealAnswer = DetermineRealAnswer()

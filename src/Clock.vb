@@ -431,10 +431,14 @@ Public Class Clock
             New Point(Me.ClientSize.Width / 2, Me.ClientSize.Height / 2)
 
 
-        ' Font size scales with radius, 8.2 points at radius 82. Any TextFont set by a caller is
-        ' replaced on every resize.
-        Me.TextFont = New Font("Microsoft Sans Serif", _
-            CSng(UserControlRadius / 10), FontStyle.Bold)
+        ' Font size scales with radius, 8.2 points at radius 82. Every resize that leaves a positive
+        ' radius replaces TextFont, a caller's included, and disposes the old one.
+        If UserControlRadius > 0 Then
+            Dim OldFont As Font = Me.TextFont
+            Me.TextFont = New Font("Microsoft Sans Serif", _
+                CSng(UserControlRadius / 10), FontStyle.Bold)
+            If Not OldFont Is Nothing Then OldFont.Dispose()
+        End If
 
     End Sub
 End Class

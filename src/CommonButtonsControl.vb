@@ -109,6 +109,9 @@ Public Class CommonButtonsControl
             Me.ResetButton.Enabled = Value
             Me.SkipButton.Enabled = Value
             Me.ClearButton.Enabled = Value
+            mSeconds = 0
+            mMinutes = 0
+            mHours = 0
             Me.Time = System.String.Format(TIME_FORMAT_STRING, 0, 0, 0)
         End Set
     End Property

@@ -74,20 +74,20 @@ Public Class MainForm
         MainMenu.MenuItems.Item(0).MenuItems.Item(0).MenuItems.Item(0).PerformClick()
         'The default setup is on.  The change of text is done within the routine
         MenuItemLogOnOff_Click(Nothing, Nothing)
-        'Make sure the Helpfile includes directory as this was giving an error in compiled code
-        mHelpFile = CurDir() & "\" & mHelpFile
+        'Make sure the Helpfile includes the program's directory, whatever the working directory
+        mHelpFile = Application.StartupPath & "\" & mHelpFile
         'Change WMV filenames to include directory they are in
-        mWMV_AddTables = Chr(34) & CurDir() & "\" & mWMV_AddTables & Chr(34)
-        mWMV_SubTables = Chr(34) & CurDir() & "\" & mWMV_SubTables & Chr(34)
-        mWMV_AdvAdd = Chr(34) & CurDir() & "\" & mWMV_AdvAdd & Chr(34)
-        mWMV_AdvSub = Chr(34) & CurDir() & "\" & mWMV_AdvSub & Chr(34)
-        mWMV_MultiTables = Chr(34) & CurDir() & "\" & mWMV_MultiTables & Chr(34)
-        mWMV_DivTables = Chr(34) & CurDir() & "\" & mWMV_DivTables & Chr(34)
-        mWMV_AdvMulti = Chr(34) & CurDir() & "\" & mWMV_AdvMulti & Chr(34)
-        mWMV_AdvDiv = Chr(34) & CurDir() & "\" & mWMV_AdvDiv & Chr(34)
-        mWMV_AdvTime = Chr(34) & CurDir() & "\" & mWMV_AdvTime & Chr(34)
-        mWMV_AdvMoney = Chr(34) & CurDir() & "\" & mWMV_AdvMoney & Chr(34)
-        mWMV_Log = Chr(34) & CurDir() & "\" & mWMV_Log & Chr(34)
+        mWMV_AddTables = Chr(34) & Application.StartupPath & "\" & mWMV_AddTables & Chr(34)
+        mWMV_SubTables = Chr(34) & Application.StartupPath & "\" & mWMV_SubTables & Chr(34)
+        mWMV_AdvAdd = Chr(34) & Application.StartupPath & "\" & mWMV_AdvAdd & Chr(34)
+        mWMV_AdvSub = Chr(34) & Application.StartupPath & "\" & mWMV_AdvSub & Chr(34)
+        mWMV_MultiTables = Chr(34) & Application.StartupPath & "\" & mWMV_MultiTables & Chr(34)
+        mWMV_DivTables = Chr(34) & Application.StartupPath & "\" & mWMV_DivTables & Chr(34)
+        mWMV_AdvMulti = Chr(34) & Application.StartupPath & "\" & mWMV_AdvMulti & Chr(34)
+        mWMV_AdvDiv = Chr(34) & Application.StartupPath & "\" & mWMV_AdvDiv & Chr(34)
+        mWMV_AdvTime = Chr(34) & Application.StartupPath & "\" & mWMV_AdvTime & Chr(34)
+        mWMV_AdvMoney = Chr(34) & Application.StartupPath & "\" & mWMV_AdvMoney & Chr(34)
+        mWMV_Log = Chr(34) & Application.StartupPath & "\" & mWMV_Log & Chr(34)
         'Show the demo notice
         DemoControl.Visible = True
     End Sub

@@ -99,9 +99,9 @@ Partial Public MustInherit Class TableAdditionSubtractionEquationProblemControl 
 		Dim UserAnswer, Answer As Integer
 		Try
 
-			' CInt throws on text that is not a number, including an empty answer, and the Catch
-			' below sorts the two cases apart.
-			UserAnswer = CInt(Equation.Answer)
+			' Integer.Parse throws on text that is not a whole number, including an empty answer, and
+			' the Catch below sorts the two cases apart.
+			UserAnswer = Integer.Parse(Equation.Answer)
 			Answer = DetermineRealAnswer()
 			' Recorded for every checked attempt, before GenerateProblem replaces the numbers
 			' after a correct answer.

@@ -77,11 +77,11 @@ Public MustInherit Class TableMultiplicationDivisionEquationProblemControl
 #Region " Control Generated Events "
 
     Protected Sub CheckButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckButton.Click
-        ' CInt throws on empty or non-numeric text, which lands in the Catch. Decimal text is
-        ' accepted and rounded, so "21.6" is checked as 22.
+        ' Integer.Parse throws on empty or non-numeric text, which lands in the Catch. Decimal text
+        ' such as "21.6" throws too, rather than being rounded to a right answer.
         Try
             'Try parsing the users answer
-            Dim userAnswer As Integer = CInt(Equation.Answer)
+            Dim userAnswer As Integer = Integer.Parse(Equation.Answer)
 
             'Figure out the correct answer
             Dim realAnswer As Integer = DetermineRealAnswer()

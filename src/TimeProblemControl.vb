@@ -281,7 +281,8 @@ Public Class TimeProblemControl
         Set(ByVal Value As Boolean)
             ' Disable/Enable everything!
             Me.AnswerTextBox.Enabled = Value
-            Me.ShowHourNumbersCheckBox.Enabled = Value
+            ' In no-ticks mode the hour-numbers checkbox stays disabled, as GenerateProblem left it.
+            Me.ShowHourNumbersCheckBox.Enabled = Value And Me.CurrentTypeOfProblem <> PROBLEM_CURRENT_TIME_5
 
             Me.TypeOfProblemComboBox.Enabled = Value
             Me.CheckButton.Enabled = Value

@@ -162,6 +162,8 @@ Public Class AdvancedProblemTests
             Assert.False(Problem.Clock.EnableHourNumbers)
             Problem.ShowHourNumbersCheckBox.Checked = True
             Assert.True(Problem.Clock.EnableHourNumbers)
+            Problem.Clock.Size = New Size(10, 10)
+            Pump(100)
 
             Problem.TypeOfProblemComboBox.Text = "Minute Hand Time"
             Enter(Problem.AnswerTextBox, "10:29")

@@ -58,7 +58,7 @@ Public Class HelpTests
         Dim Main As MainForm = StartMainForm()
         Main.MenuItemHelpContents.PerformClick()
         Main.Dispose()
-        Assert.Equal(CurDir() & "/Help.chm", Recorded(Viewer))
+        Assert.Equal(Application.StartupPath & "/Help.chm", Recorded(Viewer))
     End Sub
 
     <Fact>
@@ -66,9 +66,9 @@ Public Class HelpTests
         Dim Player As String = Recorder("wmplayer.exe")
         Dim Main As MainForm = StartMainForm()
         Main.MenuItemDemoAdvTimeMoney_Time.PerformClick()
-        Assert.Equal(CurDir() & "\Demos\AdvancedTimeMoney\Time.wmv", Recorded(Player))
+        Assert.Equal(Application.StartupPath & "\Demos\AdvancedTimeMoney\Time.wmv", Recorded(Player))
         Main.MenuItemDemoBasicMultiDiv_Div.PerformClick()
-        Assert.Equal(CurDir() & "\Demos\MultiplicationDivisionTables\Division.wmv", Recorded(Player))
+        Assert.Equal(Application.StartupPath & "\Demos\MultiplicationDivisionTables\Division.wmv", Recorded(Player))
         Main.Dispose()
     End Sub
 
@@ -147,6 +147,12 @@ Public Class StatsLogAndButtonsTests
             Assert.True(Main.TableAdditionProblem.Enabled)
             Assert.True(Main.MenuItemProblem.Enabled)
             Assert.Equal("", Main.TableAdditionProblem.ResultStatusText)
+
+            ' Enabling the strip again restarts the count from zero.
+            Assert.True(PumpUntil(Function() Main.CommonButtonsControl.Time = "Time 000:00:01"))
+            Main.CommonButtonsControl._Enabled = True
+            Assert.True(PumpUntil(Function() Main.CommonButtonsControl.Time <> "Time 000:00:00"))
+            Assert.Equal("Time 000:00:01", Main.CommonButtonsControl.Time)
         Finally
             Main.Dispose()
         End Try
