@@ -15,7 +15,7 @@ Partial Class AboutForm
     Friend WithEvents AuthorCompany As System.Windows.Forms.Label
     Friend WithEvents AuthorDescription As System.Windows.Forms.Label
     Friend WithEvents AuthorCopyright As System.Windows.Forms.Label
-    Friend WithEvents AuthorlVersion As System.Windows.Forms.Label
+    Friend WithEvents AuthorVersion As System.Windows.Forms.Label
     Friend WithEvents AuthorTitle As System.Windows.Forms.Label
 
     'Required by the Windows Form Designer
@@ -30,7 +30,7 @@ Partial Class AboutForm
         Me.AuthorCompany = New System.Windows.Forms.Label
         Me.AuthorDescription = New System.Windows.Forms.Label
         Me.AuthorCopyright = New System.Windows.Forms.Label
-        Me.AuthorlVersion = New System.Windows.Forms.Label
+        Me.AuthorVersion = New System.Windows.Forms.Label
         Me.AuthorTitle = New System.Windows.Forms.Label
         Me.SuspendLayout()
         'OKButton
@@ -61,12 +61,12 @@ Partial Class AboutForm
         Me.AuthorCopyright.Name = "AuthorCopyright"
         Me.AuthorCopyright.Size = New System.Drawing.Size(280, 32)
         Me.AuthorCopyright.TabIndex = 20
-        'AuthorlVersion
-        Me.AuthorlVersion.ImeMode = System.Windows.Forms.ImeMode.NoControl
-        Me.AuthorlVersion.Location = New System.Drawing.Point(16, 152)
-        Me.AuthorlVersion.Name = "AuthorlVersion"
-        Me.AuthorlVersion.Size = New System.Drawing.Size(280, 16)
-        Me.AuthorlVersion.TabIndex = 18
+        'AuthorVersion
+        Me.AuthorVersion.ImeMode = System.Windows.Forms.ImeMode.NoControl
+        Me.AuthorVersion.Location = New System.Drawing.Point(16, 152)
+        Me.AuthorVersion.Name = "AuthorVersion"
+        Me.AuthorVersion.Size = New System.Drawing.Size(280, 16)
+        Me.AuthorVersion.TabIndex = 18
         'AuthorTitle
         Me.AuthorTitle.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AuthorTitle.ImeMode = System.Windows.Forms.ImeMode.NoControl
@@ -81,7 +81,7 @@ Partial Class AboutForm
         Me.Controls.Add(Me.AuthorCompany)
         Me.Controls.Add(Me.AuthorDescription)
         Me.Controls.Add(Me.AuthorCopyright)
-        Me.Controls.Add(Me.AuthorlVersion)
+        Me.Controls.Add(Me.AuthorVersion)
         Me.Controls.Add(Me.AuthorTitle)
         Me.Controls.Add(Me.OKButton)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.Fixed3D

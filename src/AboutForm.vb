@@ -6,7 +6,7 @@ Public Class AboutForm
         AuthorTitle.Text = AssemblyInfoData.AssemblyTitle(AssemblyType)
         AuthorCompany.Text = AssemblyInfoData.AssemblyCompany(AssemblyType)
         AuthorDescription.Text = AssemblyInfoData.AssemblyDescription(AssemblyType)
-        AuthorlVersion.Text = "Version: " & AssemblyInfoData.AssemblyVersion(AssemblyType)
+        AuthorVersion.Text = "Version: " & AssemblyInfoData.AssemblyVersion(AssemblyType)
         AuthorCopyright.Text = AssemblyInfoData.AssemblyCopyright(AssemblyType)
     End Sub
 

@@ -33,7 +33,7 @@ Public Class MainFormTests
             Sub(Dialog)
                 Dim About As AboutForm = CType(Dialog, AboutForm)
                 Labels = {About.AuthorTitle.Text, About.AuthorCompany.Text, About.AuthorDescription.Text, _
-                          About.AuthorlVersion.Text, About.AuthorCopyright.Text}
+                          About.AuthorVersion.Text, About.AuthorCopyright.Text}
             End Sub)
         Main.Dispose()
         Assert.Equal("About SelreNo's Math Flashcard Program", Title)
