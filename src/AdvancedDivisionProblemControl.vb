@@ -216,31 +216,31 @@ Public Class AdvancedDivisionProblemControl
             LineLabels(Row).Visible = False
         Next
 
-        Dim str As String = DetermineRealAnswer_Main().ToString
+        Dim Quotient As String = DetermineRealAnswer_Main().ToString
         Dim Size As Size
         Dim Location As Point
 
         ' Example, 2209 ÷ 7 = 315: three quotient digits give 6 rows, four dividend digits give 4
         ' columns, and three underlines are shown.
-        For Row = 0 To (str.Length * 2) - 1
+        For Row = 0 To (Quotient.Length * 2) - 1
             For Column = 0 To DividendLabel.Text.Length - 1
                 AnswerTextBoxes(Row, Column).Visible = True
             Next
         Next
-        For Column = 0 To str.Length - 1
+        For Column = 0 To Quotient.Length - 1
             LineLabels(Column).Visible = True
         Next
 
         ' The width grows by 12 per quotient digit: 18 for one digit, 42 for three.
-        Size = New Size(18 + (12 * (str.Length - 1)), 31)
+        Size = New Size(18 + (12 * (Quotient.Length - 1)), 31)
         ' The pupil cannot type more digits than the quotient has.
-        AnswerLineFinalTextBox.MaxLength = str.Length
+        AnswerLineFinalTextBox.MaxLength = Quotient.Length
         AnswerLineFinalTextBox.Size = Size
 
         Location = New Point(267, 37)
         ' This right-aligns the quotient over the dividend, moving 13 per unused column. For 2209
         ' ÷ 7, X = 267 + (4 − 3) × 13 = 280.
-        Location.X = Location.X + (DividendLabel.Text.Length - str.Length) * 13
+        Location.X = Location.X + (DividendLabel.Text.Length - Quotient.Length) * 13
         AnswerLineFinalTextBox.Location = Location
         Location = New Point(283, 44)
         ' This keeps the "r" just after the last dividend column. Four digits give 283 + 3 × 13 =
@@ -274,16 +274,16 @@ Public Class AdvancedDivisionProblemControl
                 RemainderAnswerAsInteger = Integer.Parse(RemainderTextBox.Text)
             End If
 
-            Dim DetermineRealAnswerMain As Integer
-            Dim DetermineRealAnswerRemainder As Integer
-            DetermineRealAnswerMain = DetermineRealAnswer_Main()
-            DetermineRealAnswerRemainder = DetermineRealAnswer_Remainder()
+            Dim RealAnswerMain As Integer
+            Dim RealAnswerRemainder As Integer
+            RealAnswerMain = DetermineRealAnswer_Main()
+            RealAnswerRemainder = DetermineRealAnswer_Remainder()
             ' This is built before GenerateProblem can replace the labels, so it records the
             ' problem the pupil actually answered.
             ProblemAndAnswer = DividendLabel.Text & " ÷ " & DivisorLabel.Text & " = " & AnswerLineFinalTextBox.Text
             If CurrentNumberOfDigits <> PROBLEM_12_BY_1_NO_REM Then ProblemAndAnswer &= " r " & RemainderTextBox.Text
 
-            If ((CurrentNumberOfDigits = PROBLEM_12_BY_1_NO_REM) And (DetermineRealAnswerMain = AnswerAsInteger)) Or ((DetermineRealAnswerMain = AnswerAsInteger) And (DetermineRealAnswerRemainder = RemainderAnswerAsInteger)) Then
+            If ((CurrentNumberOfDigits = PROBLEM_12_BY_1_NO_REM) And (RealAnswerMain = AnswerAsInteger)) Or ((RealAnswerMain = AnswerAsInteger) And (RealAnswerRemainder = RemainderAnswerAsInteger)) Then
                 ResultStatusText = "Correct"
                 Me.CorrectAnswer = True
                 ' Only a correct answer moves on to a new problem. A wrong answer leaves the same
@@ -357,12 +357,12 @@ Public Class AdvancedDivisionProblemControl
             CheckButton.Enabled = Value
             RemainderTextBox.Enabled = Value
 
-            Dim str As String = DetermineRealAnswer_Main.ToString
+            Dim Quotient As String = DetermineRealAnswer_Main.ToString
             Dim Line As Integer
             Dim Column As Integer
             ' This covers the same rows and columns that UpdateAnswerLineTextBoxes shows. Hidden
             ' boxes keep their previous state.
-            For Line = 0 To (str.Length * 2) - 1
+            For Line = 0 To (Quotient.Length * 2) - 1
                 For Column = 0 To DividendLabel.Text.Length - 1
                     AnswerTextBoxes(Line, Column).Enabled = Value
                 Next

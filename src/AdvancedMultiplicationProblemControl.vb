@@ -328,9 +328,7 @@ Public Class AdvancedMultiplicationProblemControl
     Private Sub CheckButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckButton.Click
 
         Dim UsersAnswer As Integer
-        ' This local shadows the field of the same name, so the field is reached through
-        ' Me.CorrectAnswer.
-        Dim CorrectAnswer As Integer
+        Dim RealAnswer As Integer
 
         Try
 
@@ -338,7 +336,7 @@ Public Class AdvancedMultiplicationProblemControl
             ' handles both cases.
             UsersAnswer = Integer.Parse(AnswerLineFinalTextBox.Text)
 
-            CorrectAnswer = DetermineRealAnswer()
+            RealAnswer = DetermineRealAnswer()
 
             ' This is recorded for every numeric attempt, right or wrong. It must come before
             ' GenerateProblem, which replaces the label text.
@@ -346,7 +344,7 @@ Public Class AdvancedMultiplicationProblemControl
                                BottomNumberLabel.Text & " = " & _
                                AnswerLineFinalTextBox.Text
 
-            If CorrectAnswer = UsersAnswer Then
+            If RealAnswer = UsersAnswer Then
                 ResultStatusText = "Correct"
                 Me.CorrectAnswer = True
                 ' Only a correct answer advances. A wrong answer leaves the same problem in place

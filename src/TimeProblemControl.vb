@@ -9,14 +9,14 @@ Public Class TimeProblemControl
         RandomNumber = New Random
 
         ' Initialize initial combobox value.
-        Dim indexa As Integer = 0
+        Dim StartIndex As Integer = 0
         ' Starts on "Current Time" if it is listed, and falls back to the first item otherwise.
         ' This must run before GenerateProblem, which reads the combo text.
         If (TypeOfProblemComboBox.Items.Contains(PROBLEM_CURRENT_TIME)) Then
-            indexa = TypeOfProblemComboBox.Items.IndexOf(PROBLEM_CURRENT_TIME)
+            StartIndex = TypeOfProblemComboBox.Items.IndexOf(PROBLEM_CURRENT_TIME)
         End If
         ' Force the SelectedIndexChanged event to fire by setting the text.
-        TypeOfProblemComboBox.Text = TypeOfProblemComboBox.Items(indexa)
+        TypeOfProblemComboBox.Text = TypeOfProblemComboBox.Items(StartIndex)
 
         'Add any initialization after the InitializeComponent() call
         CorrectAnswer = False
