@@ -411,7 +411,7 @@ Public Class AdvancedMultiplicationProblemControl
             ' This is computed from the labels. After a correct check the labels already show the
             ' next problem, so the value returned is for that problem.
             Return TopNumberLabel.Text & " x " & _
-                               BottomNumberLabel.Text & " = " & CStr(DetermineRealAnswer())
+                               BottomNumberLabel.Text & " = " & DetermineRealAnswer()
         End Get
     End Property
 

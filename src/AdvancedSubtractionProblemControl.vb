@@ -406,7 +406,7 @@ Partial Public Class AdvancedSubtractionProblemControl
         Get
             ' After a correct check, the labels already hold the next problem, so this describes
             ' that one, not the one just answered.
-            Return (TopNumberValue & " - " & Me.BottomNumberLabel.Text & " = " & CStr(DetermineRealAnswer))
+            Return (TopNumberValue & " - " & Me.BottomNumberLabel.Text & " = " & DetermineRealAnswer())
         End Get
 
     End Property

@@ -7,9 +7,7 @@ Imports System.Reflection
 Public Class AssemblyInfoData
 
     Public Shared Function AssemblyName(ByVal AsmType As Type) As String
-        Dim FullName As String
-        FullName = AsmType.Assembly.GetName().Name.ToString()
-        Return FullName
+        Return AsmType.Assembly.GetName().Name
     End Function
 
     Public Shared Function AssemblyCopyright(ByVal AsmType As Type) As String

@@ -34,9 +34,9 @@ Public Class Clock
     Private Const TICK_START As Double = 0.9
     Private Const LENGTH_OF_MINUTE_HAND As Double = 0.82
     ''' <summary>
-    ''' The hour hand reaches 0.492 of the radius, shorter than the minute hand at 0.82.
+    ''' The hour hand is six tenths of the minute hand, 0.492 of the radius.
     ''' </summary>
-    Private Const LENGTH_OF_HOUR_HAND As Double = 0.49199999999999994
+    Private Const LENGTH_OF_HOUR_HAND As Double = 0.6 * LENGTH_OF_MINUTE_HAND
     ''' <summary>
     ''' These three are radius thresholds in pixels: below 15 nothing is drawn, numbers need more
     ''' than 50 and ticks more than 60.

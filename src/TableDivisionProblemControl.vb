@@ -62,9 +62,8 @@ Public Class TableDivisionProblemControl
         'Ex: 11 [1] /[2] 3 *[3] 11 = 33[4] = 3
         'Ex: 2 [1] /[2] 3 *[3] 2 = 6[4] = 3
 
-        Dim ans As Integer = CInt(NumberArray(ProblemNumber)) * tableToUse
         ' For slot 0 the entry is "9" and the table is 11, so this gives 99 ÷ 11 = 9.
-        MyBase.Equation.FirstNumber = ans
+        MyBase.Equation.FirstNumber = CInt(NumberArray(ProblemNumber)) * tableToUse
         MyBase.Equation.SecondNumber = tableToUse
 
         'Get the Direction
